@@ -8,7 +8,8 @@ Friend Class frmMktg
 	''' <summary>
 	''' The ANSI entry point converts path strings to the system code page before passing them on.
 	''' </summary>
-	Private Declare Function ShellExecute Lib "shell32.dll"  Alias "ShellExecuteA"(ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+	<System.Runtime.InteropServices.DllImport("shell32.dll", EntryPoint:="ShellExecuteA")> Private Shared Function ShellExecute(ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+	End Function
 	Private Sub frmMktg_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		On Error GoTo ErrHandler
 		

@@ -50,7 +50,8 @@ Friend Class frmOnlineDoc
     Private AppPDFsAppID_CJC(mcnMAX_KEYS_CJC) As String
     Private AppPDFsDescr_CJC(mcnMAX_KEYS_CJC) As String
 
-    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    <System.Runtime.InteropServices.DllImport("shell32.dll", EntryPoint:="ShellExecuteA")> Private Shared Function ShellExecute(ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    End Function
 
 ''' <summary>
 ''' Fills and enables one label for each manual found, in both groups.
