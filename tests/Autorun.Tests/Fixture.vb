@@ -53,7 +53,9 @@ Module Fixture
 	''' <summary>A script that appends its name, arguments and folder to the run log.</summary>
 	Public Sub Recorder(ByVal sFile As String, ByVal sName As String)
 		Directory.CreateDirectory(Path.GetDirectoryName(Out & sFile))
-		File.WriteAllText(Out & sFile, "#!/bin/sh" & vbLf & "printf '%s ' " & sName & " ""$@"" >> '" & RunLog & "'" & vbLf & "printf 'in %s\n' ""$PWD"" >> '" & RunLog & "'" & vbLf)
+		' One write a line, as setups may run at the same time.
+		File.WriteAllText(Out & sFile, "#!/bin/sh" & vbLf & "line=" & sName & vbLf & "for a in ""$@""; do line=""$line $a""; done" & vbLf &
+						  "printf '%s in %s\n' ""$line"" ""$PWD"" >> '" & RunLog & "'" & vbLf)
 		Process.Start("chmod", "+x """ & Out & sFile & """").WaitForExit()
 	End Sub
 
@@ -108,6 +110,22 @@ Module Fixture
 		Info.WorkingDirectory = WorkDir
 		Return Process.Start(Info)
 	End Function
+
+	''' <summary>
+	''' Starts the program with Arg in WorkDir, clicks the window named sWindow as sClick says
+	''' ("click 1", "click --repeat 2 1"), and checks that the run log gets sLine and the program ends.
+	''' </summary>
+	Public Sub ClickToEnd(ByVal Arg As String, ByVal WorkDir As String, ByVal sWindow As String, ByVal sClick As String, ByVal sLine As String)
+		Using Program As Process = StartProgram(Arg, WorkDir)
+			Try
+				Xdotool("mousemove --window " & FindWindow(sWindow) & " 5 5 " & sClick)
+				Assert.True(Ran(sLine))
+				Assert.True(Program.WaitForExit(20000))
+			Finally
+				If Not Program.HasExited Then Program.Kill()
+			End Try
+		End Using
+	End Sub
 
 	''' <summary>Runs xdotool and returns what it printed.</summary>
 	Public Function Xdotool(ByVal sArgs As String) As String

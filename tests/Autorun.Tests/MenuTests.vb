@@ -31,15 +31,7 @@ Public Class MenuTests
 		Dim sCD As String = Path.Combine(Path.GetTempPath(), "autorun-cd")
 		Directory.CreateDirectory(sCD)
 		File.Copy(Out & "cursor.bmp", Path.Combine(sCD, "cursor.bmp"), True)
-		Using Program As Process = StartProgram("", sCD)
-			Try
-				Xdotool("mousemove --window " & FindWindow("Install Test") & " 5 5 click --repeat 2 1")
-				Assert.True(Ran("java -jar setup.jar in " & sCD))
-				Assert.True(Program.WaitForExit(20000))
-			Finally
-				If Not Program.HasExited Then Program.Kill()
-			End Try
-		End Using
+		ClickToEnd("", sCD, "Install Test", "click --repeat 2 1", "java -jar setup.jar in " & sCD)
 	End Sub
 
 	<Fact>
@@ -48,10 +40,10 @@ Public Class MenuTests
 		Using Menu As New frmAutoRun()
 			Menu.Show()
 			Dim Opened As Form = Raise(Menu.lblBtnText(3), "OnDoubleClick",
-											Sub(f)
-												Raise(CType(f, frmBasis).InstBasisProducts(1), "OnClick")
-												Raise(CType(f, frmBasis).InstBasisProducts(2), "OnClick")
-											End Sub)
+				Sub(f)
+					Raise(CType(f, frmBasis).InstBasisProducts(1), "OnClick")
+					Raise(CType(f, frmBasis).InstBasisProducts(2), "OnClick")
+				End Sub)
 			Assert.IsType(Of frmBasis)(Opened)
 		End Using
 		Assert.True(Ran("gen60c in " & Here))
@@ -91,15 +83,15 @@ Public Class MenuTests
 		Using Menu As New frmAutoRun()
 			Menu.Show()
 			Dim Opened As Form = Raise(Menu.lblBtnText(1), "OnDoubleClick",
-											Sub(f)
-												Dim Docs As frmOnlineDoc = f
-												For Each Label As Label In {Docs.lblCases(0), Docs.lblCases(1), Docs.lblCases(2), Docs.lblCasesCJC(0), Docs.lblCasesCJC(1)}
-													Texts.Add(Label.Text)
-													Enabled.Add(Label.Enabled)
-												Next
-												Boxes.Add(Raise(Docs.lblCases(1), "OnClick"))
-												Boxes.Add(Raise(Docs.lblCasesCJC(0), "OnClick"))
-											End Sub)
+				Sub(f)
+					Dim Docs As frmOnlineDoc = f
+					For Each Label As Label In {Docs.lblCases(0), Docs.lblCases(1), Docs.lblCases(2), Docs.lblCasesCJC(0), Docs.lblCasesCJC(1)}
+						Texts.Add(Label.Text)
+						Enabled.Add(Label.Enabled)
+					Next
+					Boxes.Add(Raise(Docs.lblCases(1), "OnClick"))
+					Boxes.Add(Raise(Docs.lblCasesCJC(0), "OnClick"))
+				End Sub)
 			Assert.IsType(Of frmOnlineDoc)(Opened)
 		End Using
 		Assert.Equal({"Payables", "Ledger", "", "Job Cost", ""}, Texts)

@@ -17,15 +17,7 @@ Public Class SetupFormTests
 	<Fact>
 	Public Sub ResourceManagerRunsItsCommandThenEnds()
 		Prepare()
-		Using Program As Process = StartProgram("frmOSASRM", Out)
-			Try
-				Xdotool("mousemove --window " & FindWindow("Open Windows Resource Manager") & " 5 5 click 1")
-				Assert.True(Ran("rm in " & Here))
-				Assert.True(Program.WaitForExit(20000))
-			Finally
-				If Not Program.HasExited Then Program.Kill()
-			End Try
-		End Using
+		ClickToEnd("frmOSASRM", Out, "Open Windows Resource Manager", "click 1", "rm in " & Here)
 	End Sub
 
 	<Fact>
