@@ -1,8 +1,5 @@
 ' Stand-in for LabelArray of the VB6 compatibility library (Microsoft.VisualBasic.Compatibility.VB6),
 ' which is not to be had here: a control array of labels, with only the members that Autorun calls.
-Imports System.Collections.Generic
-Imports System.ComponentModel
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.Compatibility.VB6
 	Public Class LabelArray

@@ -1,6 +1,5 @@
 ' Stand-in for the Support module of the VB6 compatibility library (Microsoft.VisualBasic.Compatibility.VB6),
 ' which is not to be had here: twips conversion at the screen's DPI and Format, as Autorun calls them.
-Imports System.Drawing
 
 Namespace Microsoft.VisualBasic.Compatibility.VB6
 	Public Module Support

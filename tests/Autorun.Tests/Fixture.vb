@@ -1,6 +1,3 @@
-Imports System.Diagnostics
-Imports System.Reflection
-
 ''' <summary>
 ''' What the tests share: an autorun.inf, setup scripts, a java and an xdg-open that record how
 ''' they were run, and ways to drive the forms and the program as a user does.

@@ -1,5 +1,3 @@
-Imports Autorun
-
 Public Class MarketingTests
 	<Fact>
 	Public Sub LabelsOpenTheirDocumentsAndTheReadersAddress()

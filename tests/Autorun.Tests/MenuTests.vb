@@ -1,5 +1,3 @@
-Imports Autorun
-
 ''' <summary>The CD menu, frmAutoRun, and the forms it opens.</summary>
 Public Class MenuTests
 	<Fact>

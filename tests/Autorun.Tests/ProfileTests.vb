@@ -1,5 +1,3 @@
-Imports Autorun
-
 Public Class ProfileTests
 	<Fact>
 	Public Sub ReadsTrimmedValuesByNameInAnyCaseAndEmptyWhereMissing()

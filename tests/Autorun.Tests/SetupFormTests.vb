@@ -1,5 +1,3 @@
-Imports Autorun
-
 ''' <summary>The license manager, resource manager and workstation setup forms.</summary>
 Public Class SetupFormTests
 	<Fact>
