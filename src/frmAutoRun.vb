@@ -76,6 +76,8 @@ Friend Class frmAutoRun
 						'Shell of setup.jar
 						Dim s As String
 						s = "java -jar setup.jar"
+						' setup.jar is on the CD, in the program's folder.
+						ChDir(msAppPath)
 						' Style 0 starts java with a hidden window, and Shell returns without
 						' waiting, so End then closes the menu while the installer runs on.
 						ReturnCode = Shell(s, 0)
@@ -86,7 +88,8 @@ Friend Class frmAutoRun
 					Case 1
 						frmOnlineDoc.ShowDialog()
 					Case 2
-						' "." opens the current working directory in Explorer.
+						' "." opens the CD's folder, the program's own, in Explorer.
+						ChDir(msAppPath)
 						ReturnCode = Shell("Explorer .", 1)
 					Case 3
 						frmBasis.ShowDialog()
@@ -212,8 +215,7 @@ Friend Class frmAutoRun
 		'assign custom pointer cursor
 		Dim bPointer As Bitmap
 
-		' The bitmap is opened from the current working directory, not from msAppPath.
-		bPointer = System.Drawing.Image.FromFile("cursor.bmp")
+		bPointer = System.Drawing.Image.FromFile(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "cursor.bmp"))
 
 		' White pixels become transparent so the pointer sits cleanly on the background image.
 		bPointer.MakeTransparent(Color.White)

@@ -84,8 +84,8 @@ Partial Friend Class frmBLM
 		Exit Function
 		
 		
-' Launch failures, such as a missing setup file, end here without any message.
 ErrHandler: 
+		MsgBox(Err.Number & "--" & Err.Description)
 		Exit Function
 		
 	End Function

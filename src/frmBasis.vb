@@ -13,9 +13,8 @@ Friend Class frmBasis
 		Me.Left = Microsoft.VisualBasic.Compatibility.VB6.Support.TwipsToPixelsX(Int((Microsoft.VisualBasic.Compatibility.VB6.Support.PixelsToTwipsX(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width) - Microsoft.VisualBasic.Compatibility.VB6.Support.PixelsToTwipsX(Me.Width)) / 2))
 		Me.Top = Microsoft.VisualBasic.Compatibility.VB6.Support.TwipsToPixelsY(Int((Microsoft.VisualBasic.Compatibility.VB6.Support.PixelsToTwipsY(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height) - Microsoft.VisualBasic.Compatibility.VB6.Support.PixelsToTwipsY(Me.Height)) / 2))
 		
-		' The relative name is resolved against the current directory, not the application folder.
 		' One bitmap is shared by both pointers, with white made transparent.
-		LoadPic = System.Drawing.Image.FromFile("cursor.bmp")
+		LoadPic = System.Drawing.Image.FromFile(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "cursor.bmp"))
 		LoadPic.MakeTransparent(System.Drawing.Color.White)
 		picPointer1.Image = LoadPic
 		picPointer2.Image = LoadPic

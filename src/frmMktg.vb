@@ -34,7 +34,7 @@ ErrHandler:
 	Private Sub InstAcrobat_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles InstAcrobat.Click
 		Dim Index As Short = InstAcrobat.GetIndex(eventSender)
 		Dim lWin As Integer
-		lWin = ShellExecute(0, "open", "http://www.adobe.com", 0, 0, 1)
+		lWin = ShellExecute(0, "open", "http://www.adobe.com", vbNullString, vbNullString, 1)
 	End Sub
 	
 	Private Sub lblCases_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblCases.Click

@@ -90,8 +90,8 @@ Friend Class frmOSASRM
 		'-------------------------------------------------------------------------
 		If msOSAS(Index) <> vbNullString Then
 			Dim dwTemp As Integer
-			' End closes the whole program once the installer has started. Any error from Shell
-			' goes to ErrHandler and is dropped with no message.
+			' End closes the whole program once the installer has started. An error from Shell
+			' goes to ErrHandler, which shows it.
 			dwTemp = Shell(msOSAS(Index), AppWinStyle.NormalFocus)
 			End
 		Else
@@ -100,6 +100,7 @@ Friend Class frmOSASRM
 		Exit Function
 		
 ErrHandler: 
+		MsgBox(Err.Number & "--" & Err.Description)
 	End Function
 	
 	Private Sub frmOSASRM_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load

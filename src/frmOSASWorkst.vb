@@ -84,7 +84,7 @@ Friend Class frmOSASWorkst
 		If msOSASWorkst(Index) <> vbNullString Then
 			Dim dwTemp As Integer
 			' Unlike the Resource Manager form, the program keeps running here, so a second click
-			' starts the installer again. Shell errors are swallowed by ErrHandler.
+			' starts the installer again. ErrHandler shows Shell's errors.
 			dwTemp = Shell(msOSASWorkst(Index), AppWinStyle.NormalFocus)
 		Else
 			MsgBox("This selection is not yet available.", MsgBoxStyle.Information)
@@ -92,6 +92,7 @@ Friend Class frmOSASWorkst
 		Exit Function
 		
 ErrHandler: 
+		MsgBox(Err.Number & "--" & Err.Description)
 	End Function
 	
 	

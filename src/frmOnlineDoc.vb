@@ -260,10 +260,9 @@ End Function
         Status = DisplayAvailPDFs()
 
         ' The bitmap is loaded after the lists are filled, so if it is missing or unreadable, the
-        ' error message appears and the markers just stay blank. The relative name resolves
-        ' against the current directory, not msAppPath. One Bitmap instance is shared by all 32
-        ' markers.
-        Cursor = System.Drawing.Bitmap.FromFile("cursor.bmp")
+        ' error message appears and the markers just stay blank. One Bitmap instance is shared by
+        ' all 32 markers.
+        Cursor = System.Drawing.Bitmap.FromFile(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "cursor.bmp"))
         ' White pixels become transparent so the marker sits on the form's background image
         ' without a white box.
         Cursor.MakeTransparent(System.Drawing.Color.White)

@@ -24,12 +24,11 @@ Public Class MenuTests
 	End Sub
 
 	<Fact>
-	Public Sub InstallRunsJavaInTheCurrentFolderThenEnds()
+	Public Sub StartedElsewhereInstallRunsJavaInTheProgramsFolderThenEnds()
 		Prepare()
-		Dim sCD As String = Path.Combine(Path.GetTempPath(), "autorun-cd")
-		Directory.CreateDirectory(sCD)
-		File.Copy(Out & "cursor.bmp", Path.Combine(sCD, "cursor.bmp"), True)
-		ClickToEnd("", sCD, "Install Test", "click --repeat 2 1", "java -jar setup.jar in " & sCD)
+		' A folder without cursor.bmp or setup.jar.
+		Dim sElsewhere As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+		ClickToEnd("", sElsewhere, "Install Test", "click --repeat 2 1", "java -jar setup.jar in " & Here)
 	End Sub
 
 	<Fact>
@@ -63,7 +62,7 @@ Public Class MenuTests
 	End Sub
 
 	<Fact>
-	Public Sub BrowseThisCDGivesExplorerTheCurrentFolder()
+	Public Sub BrowseThisCDGivesExplorerTheProgramsFolder()
 		Prepare()
 		Using Menu As New frmAutoRun()
 			Menu.Show()
