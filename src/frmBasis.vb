@@ -6,7 +6,7 @@ Friend Class frmBasis
 	Private Sub frmBasis_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Dim LoadPic As System.Drawing.Bitmap
 		
-		On Error GoTo Error_Renamed
+		On Error GoTo ErrHandler
 		
 		' Centers the form on the primary screen. The difference is halved and truncated in twips,
 		' then converted back, e.g. at 96 DPI a 1920 px screen and 336 px form give Left = 792.
@@ -20,7 +20,7 @@ Friend Class frmBasis
 		picPointer2.Image = LoadPic
 		
 		Exit Sub
-Error_Renamed: 
+ErrHandler: 
 		MsgBox(Err.Number & "--" & Err.Description)
 	End Sub
 	
@@ -32,7 +32,7 @@ Error_Renamed:
 		Dim File As String
 		Dim TORNERIODir, AatrixDir, BasisDir As String
 		
-		On Error GoTo Error_Renamed
+		On Error GoTo ErrHandler
 		
 		' DirectoryPath ends in a backslash only at a drive root such as "D:\", so the separator
 		' is added only when absent.
@@ -62,7 +62,7 @@ Error_Renamed:
 		End If
 		
 		Exit Sub
-Error_Renamed: 
+ErrHandler: 
 		MsgBox(Err.Number & "--" & Err.Description)
 	End Sub
 	
@@ -76,7 +76,7 @@ Error_Renamed:
 	''' Labels get their own MouseMove, so this fires only over the bare form and hides both
 	''' pointers.
 	''' </summary>
-	Private Sub frmAutoRun_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+	Private Sub frmBasis_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
 		Call IconsOff()
 	End Sub
 	

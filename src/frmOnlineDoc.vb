@@ -399,7 +399,7 @@ End Sub
     ''' If the form itself gets the move, the mouse is not over an enabled label, so every marker is
     ''' cleared.
     ''' </summary>
-    Private Sub frmOnLin_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub frmOnlineDoc_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         'Call the function to turn the bitmaps off.
         'since there is no clicking by the mouse, no need to Call another function to
         'start the next form.
