@@ -42,8 +42,8 @@ Friend Class frmOSASRM
 	''' value is never set, so it is always 0.
 	''' </summary>
 	Function FetchInfKeyValue() As Short
-		Dim nRoot, nCntr, nPos As Short
-		Dim nKeyCntr1, nKeyCntr2 As Short
+		Dim nRoot As Short
+		Dim nKeyCntr1, nSearchPos As Short
 		Dim sValue As String
 		Dim sTemp As String
 		'--------------------------------------------------------------------------------
@@ -56,23 +56,23 @@ Friend Class frmOSASRM
 			' An empty key leaves its slot unset, so clicking that choice shows the "not yet
 			' available" message.
 			If sTemp <> vbNullString Then
-				nKeyCntr2 = 0
-				nRoot = InStr(nKeyCntr2 + 1, sTemp, mcsDELIM_EXE, CompareMethod.Text)
+				nSearchPos = 0
+				nRoot = InStr(nSearchPos + 1, sTemp, mcsDELIM_EXE, CompareMethod.Text)
 				
 				If nRoot > 0 Then
 					sValue = vbNullString
 					Do While nRoot > 0
-						' nKeyCntr2 counts the characters already copied; this copies the text
+						' nSearchPos counts the characters already copied; this copies the text
 						' from there up to the next marker.
-						sValue = sValue & Mid(sTemp, nKeyCntr2 + 1, nRoot - (nKeyCntr2 + 1))
+						sValue = sValue & Mid(sTemp, nSearchPos + 1, nRoot - (nSearchPos + 1))
 						sValue = sValue & msAppPath
 						' Skip past the 8-character marker, e.g. a marker found at 1 moves the
 						' copied count to 8.
-						nKeyCntr2 = nRoot + Len(mcsDELIM_EXE) - 1
-						nRoot = InStr(nKeyCntr2 + 1, sTemp, mcsDELIM_EXE, CompareMethod.Text)
+						nSearchPos = nRoot + Len(mcsDELIM_EXE) - 1
+						nRoot = InStr(nSearchPos + 1, sTemp, mcsDELIM_EXE, CompareMethod.Text)
 					Loop 
 					' Append whatever follows the last marker.
-					sValue = sValue & Mid(sTemp, nKeyCntr2 + 1, Len(sTemp) - nKeyCntr2)
+					sValue = sValue & Mid(sTemp, nSearchPos + 1, Len(sTemp) - nSearchPos)
 					msOSAS(nKeyCntr1 - 1) = sValue
 				Else
 					msOSAS(nKeyCntr1 - 1) = sTemp

@@ -39,8 +39,8 @@ Friend Class frmOSASWorkst
 	''' Always returns 0.
 	''' </summary>
 	Function FetchInfKeyValue() As Short
-		Dim nRoot, nCntr, nPos As Short
-		Dim nKeyCntr1, nKeyCntr2 As Short
+		Dim nRoot As Short
+		Dim nKeyCntr1, nSearchPos As Short
 		Dim sValue As String
 		Dim sTemp As String
 		'--------------------------------------------------------------------------------
@@ -53,21 +53,21 @@ Friend Class frmOSASWorkst
 			' An empty key leaves its slot unset, so that choice shows the "not yet available"
 			' message.
 			If sTemp <> vbNullString Then
-				nKeyCntr2 = 0
-				nRoot = InStr(nKeyCntr2 + 1, sTemp, mcsDELIM_EXE, CompareMethod.Text)
+				nSearchPos = 0
+				nRoot = InStr(nSearchPos + 1, sTemp, mcsDELIM_EXE, CompareMethod.Text)
 				
 				If nRoot > 0 Then
 					sValue = vbNullString
 					Do While nRoot > 0
-						sValue = sValue & Mid(sTemp, nKeyCntr2 + 1, nRoot - (nKeyCntr2 + 1))
+						sValue = sValue & Mid(sTemp, nSearchPos + 1, nRoot - (nSearchPos + 1))
 						sValue = sValue & msAppPath
 						' Move the copied count past the marker: a marker at 5 gives 5 + 8 - 1 =
 						' 12, so the next search starts at 13.
-						nKeyCntr2 = nRoot + Len(mcsDELIM_EXE) - 1
-						nRoot = InStr(nKeyCntr2 + 1, sTemp, mcsDELIM_EXE, CompareMethod.Text)
+						nSearchPos = nRoot + Len(mcsDELIM_EXE) - 1
+						nRoot = InStr(nSearchPos + 1, sTemp, mcsDELIM_EXE, CompareMethod.Text)
 					Loop 
 					' Copy the tail after the last marker.
-					sValue = sValue & Mid(sTemp, nKeyCntr2 + 1, Len(sTemp) - nKeyCntr2)
+					sValue = sValue & Mid(sTemp, nSearchPos + 1, Len(sTemp) - nSearchPos)
 					msOSASWorkst(nKeyCntr1 - 1) = sValue
 				Else
 					msOSASWorkst(nKeyCntr1 - 1) = sTemp
