@@ -49,15 +49,12 @@ Friend Class frmAutoRun
 						' rest, e.g. "Browse This CD,Open the disc" gives "Browse This CD" and
 						' "Open the disc".
 						Case Is > 0
-							lsLabel = vbNullString
-							lsLabel = lsLabel & Mid(lsTemp, 1, lnComma - 1)
+							lsLabel = Mid(lsTemp, 1, lnComma - 1)
 							lblBtnText(lnLoop - 1).Text = lsLabel
 							'Set internal array
 							msLabel(lnLoop - 1) = lsLabel
 							'Now get Descript
-							lsLabel = vbNullString
-							lsLabel = lsLabel & Mid(lsTemp, lnComma + 1, Len(lsTemp))
-							msDescr(lnLoop - 1) = lsLabel
+							msDescr(lnLoop - 1) = Mid(lsTemp, lnComma + 1, Len(lsTemp))
 							'else if no comma use whole string for LBL
 						Case Else
 							lblBtnText(lnLoop - 1).Text = lsTemp
@@ -69,18 +66,14 @@ Friend Class frmAutoRun
 	End Function
 
 	Public Function FireIcon(ByRef Index As Short)
-		Dim ReturnCode As Integer
-
 		Select Case Index
 					Case 0
 						'Shell of setup.jar
-						Dim s As String
-						s = "java -jar setup.jar"
 						' setup.jar is on the CD, in the program's folder.
 						ChDir(msAppPath)
 						' Style 0 starts java with a hidden window, and Shell returns without
 						' waiting, so End then closes the menu while the installer runs on.
-						ReturnCode = Shell(s, 0)
+						Shell("java -jar setup.jar", 0)
 						
 						'End
 						End
@@ -90,7 +83,7 @@ Friend Class frmAutoRun
 					Case 2
 						' "." opens the CD's folder, the program's own, in Explorer.
 						ChDir(msAppPath)
-						ReturnCode = Shell("Explorer .", 1)
+						Shell("Explorer .", 1)
 					Case 3
 						frmBasis.ShowDialog()
 		End Select
@@ -200,7 +193,6 @@ Friend Class frmAutoRun
 
 
 		'Set variables
-		Dim lnKeyVal As Short
 		msAppPath = My.Application.Info.DirectoryPath
 		' A drive root such as D:\ already ends in a backslash, so one is added only when it is
 		' missing.
@@ -210,7 +202,7 @@ Friend Class frmAutoRun
 		msInfPath = msAppPath & mcsINF_FILE
 
 		'Get inf File values
-		lnKeyVal = FetchInfKeyValue
+		FetchInfKeyValue()
 
 		'assign custom pointer cursor
 		Dim bPointer As Bitmap

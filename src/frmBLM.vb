@@ -109,8 +109,7 @@ ErrHandler:
 			msAppPath = msAppPath & "\"
 		End If
 		msInfPath = msAppPath & mcsINF_FILE
-		Dim nResults As Short
-		nResults = FetchInfKeyValue()
+		FetchInfKeyValue()
 		
 		Exit Sub
 		

@@ -33,8 +33,7 @@ ErrHandler:
 	
 	Private Sub InstAcrobat_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles InstAcrobat.Click
 		Dim Index As Short = InstAcrobat.GetIndex(eventSender)
-		Dim lWin As Integer
-		lWin = ShellExecute(0, "open", "http://www.adobe.com", vbNullString, vbNullString, 1)
+		ShellExecute(0, "open", "http://www.adobe.com", vbNullString, vbNullString, 1)
 	End Sub
 	
 	Private Sub lblCases_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblCases.Click
@@ -105,9 +104,8 @@ ErrHandler:
 				Dest = cPath & "specs\baspec.pdf"
 		End Select
 		
-		Dim iRetVal As Integer
 		' A null verb runs the file type's default action, and 3 opens the window maximized.
-		iRetVal = ShellExecute(Me.Handle.ToInt32, vbNullString, Dest, vbNullString, "", 3)
+		ShellExecute(Me.Handle.ToInt32, vbNullString, Dest, vbNullString, "", 3)
 
 Exit Sub
 
@@ -118,7 +116,6 @@ ErrorHandler:
 	Private Sub lblTopics_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblTopics.Click
 		Dim Index As Short = lblTopics.GetIndex(eventSender)
 		Dim cR As String
-		Dim iRet As Integer
 		Dim sTemp As String
 		
 		On Error GoTo ErrorHandler
@@ -135,13 +132,13 @@ ErrorHandler:
 			Case 1 'demo cds
 				cR = sTemp & "Demos\Setup.exe"
 				' Shell starts the executable directly instead of going through file associations.
-				iRet = Shell(cR, AppWinStyle.MaximizedFocus)
+				Shell(cR, AppWinStyle.MaximizedFocus)
 			Case 2
 				cR = sTemp & "Rfd\Reports and Features Digest.htm"
-				iRet = ShellExecute(Me.Handle.ToInt32, vbNullString, cR, vbNullString, "", 3)
+				ShellExecute(Me.Handle.ToInt32, vbNullString, cR, vbNullString, "", 3)
 			Case 3
 				cR = sTemp & "WhitePapers\Trvwhtp.doc"
-				iRet = ShellExecute(Me.Handle.ToInt32, vbNullString, cR, vbNullString, "", 3)
+				ShellExecute(Me.Handle.ToInt32, vbNullString, cR, vbNullString, "", 3)
 		End Select
 
 Exit Sub

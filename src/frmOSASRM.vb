@@ -89,10 +89,9 @@ Friend Class frmOSASRM
 		' Generalized command button interpreter
 		'-------------------------------------------------------------------------
 		If msOSAS(Index) <> vbNullString Then
-			Dim dwTemp As Integer
 			' End closes the whole program once the installer has started. An error from Shell
 			' goes to ErrHandler, which shows it.
-			dwTemp = Shell(msOSAS(Index), AppWinStyle.NormalFocus)
+			Shell(msOSAS(Index), AppWinStyle.NormalFocus)
 			End
 		Else
 			MsgBox("This selection is not yet available.", MsgBoxStyle.Information)
@@ -104,9 +103,6 @@ ErrHandler:
 	End Function
 	
 	Private Sub frmOSASRM_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		Dim nNotUsed As Short
-		
-		
 		On Error GoTo ErrHandler
 		
 		
@@ -130,7 +126,7 @@ ErrHandler:
 		'Fetch keys for buttons when page loads
 		' Fetch command button keys
 		'-----------------------------
-		nNotUsed = FetchInfKeyValue()
+		FetchInfKeyValue()
 		
 		Exit Sub
 		

@@ -82,10 +82,9 @@ Friend Class frmOSASWorkst
 		' Generalized command button interpreter
 		'-------------------------------------------------------------------------
 		If msOSASWorkst(Index) <> vbNullString Then
-			Dim dwTemp As Integer
 			' Unlike the Resource Manager form, the program keeps running here, so a second click
 			' starts the installer again. ErrHandler shows Shell's errors.
-			dwTemp = Shell(msOSASWorkst(Index), AppWinStyle.NormalFocus)
+			Shell(msOSASWorkst(Index), AppWinStyle.NormalFocus)
 		Else
 			MsgBox("This selection is not yet available.", MsgBoxStyle.Information)
 		End If
@@ -97,9 +96,6 @@ ErrHandler:
 	
 	
 	Private Sub frmOSASWorkst_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		Dim nNotUsed As Short
-		
-		
 		On Error GoTo ErrHandler
 		
 		
@@ -124,7 +120,7 @@ ErrHandler:
 		'Fetch keys for buttons when page loads
 		' Fetch command button keys
 		'-----------------------------
-		nNotUsed = FetchInfKeyValue()
+		FetchInfKeyValue()
 		
 		Exit Sub
 		

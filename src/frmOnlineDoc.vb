@@ -166,9 +166,7 @@ End Function
 ''' </summary>
 Function FetchInfKeyValue() As Short
 
-    Dim PDF_Index As Short
     Dim inf_curval As String
-    Dim product_desc As String
     Dim field_x As Short
 
     Dim InfIndex As Short
@@ -190,12 +188,8 @@ Function FetchInfKeyValue() As Short
 
                 'Storing AppID id corresponds to PDFs in AppID_index parse field_x - 1
 
-                product_desc = vbNullString
-                product_desc = product_desc & Mid(inf_curval, 1, field_x - 1)
-                msOnlineDocAppID(InfIndex) = product_desc
-                product_desc = vbNullString
-                product_desc = product_desc & Mid(inf_curval, field_x + 1, Len(inf_curval))
-                msOnlineDocAppDescr(InfIndex) = product_desc
+                msOnlineDocAppID(InfIndex) = Mid(inf_curval, 1, field_x - 1)
+                msOnlineDocAppDescr(InfIndex) = Mid(inf_curval, field_x + 1, Len(inf_curval))
 
             End If
         End If
@@ -214,12 +208,8 @@ Function FetchInfKeyValue() As Short
 
                 'Storing AppID id corresponds to PDFs in AppID_CJ_index parse field_x - 1
 
-                product_desc = vbNullString
-                product_desc = product_desc & Mid(inf_curval, 1, field_x - 1)
-                msOnlineDocAppIDCJC(InfIndex) = product_desc
-                product_desc = vbNullString
-                product_desc = product_desc & Mid(inf_curval, field_x + 1, Len(inf_curval))
-                msOnlineDocAppDescrCJC(InfIndex) = product_desc
+                msOnlineDocAppIDCJC(InfIndex) = Mid(inf_curval, 1, field_x - 1)
+                msOnlineDocAppDescrCJC(InfIndex) = Mid(inf_curval, field_x + 1, Len(inf_curval))
 
             End If
         End If
@@ -235,7 +225,6 @@ End Function
 
         On Error GoTo ErrHandler
 
-        Dim Status As Short
         Dim Cursor As System.Drawing.Bitmap
 
 
@@ -254,10 +243,10 @@ End Function
 
         ' Order matters here. The inf values feed the file checks, and the counts from those
         ' checks drive which labels are filled.
-        Status = FetchInfKeyValue()
+        FetchInfKeyValue()
         NumOfPDFs = FetchAvailablePDFs()
         NumofPDFsCJC = FetchAvailablePDFsCJC()
-        Status = DisplayAvailPDFs()
+        DisplayAvailPDFs()
 
         ' The bitmap is loaded after the lists are filled, so if it is missing or unreadable, the
         ' error message appears and the markers just stay blank. One Bitmap instance is shared by
@@ -334,7 +323,6 @@ Private Sub lblCases_Click(ByVal eventSender As System.Object, ByVal eventArgs A
         ' only comes from a label that shows a manual found on the media.
         Dim Index As Short = lblCases.GetIndex(eventSender)
         Dim FileName As String
-        Dim X As Integer
 
         On Error GoTo ErrHandler
 
@@ -343,9 +331,9 @@ Private Sub lblCases_Click(ByVal eventSender As System.Object, ByVal eventArgs A
         FileName = msAppPath & "\osas\bbj\" & AppPDFsAppID(Index + 1) & "\document\" & AppPDFsAppID(Index + 1) & "DOC.PDF"
 
         ' A null operation runs the file's default verb, and 3 is SW_SHOWMAXIMIZED. ShellExecute
-        ' reports failure in X as a value of 32 or less and raises no error, so ErrHandler only
+        ' reports failure as a return value of 32 or less and raises no error, so ErrHandler only
         ' covers building the path.
-        X = ShellExecute(Me.Handle.ToInt32, Nothing, FileName, Nothing, "", 3)
+        ShellExecute(Me.Handle.ToInt32, Nothing, FileName, Nothing, "", 3)
 
         Exit Sub
 
@@ -359,14 +347,13 @@ Private Sub lblCasesCJC_Click(ByVal eventSender As System.Object, ByVal eventArg
         ' Slot k here shows CJC manual k + 1, as in lblCases_Click.
         Dim Index As Short = lblCasesCJC.GetIndex(eventSender)
         Dim FileName As String
-        Dim X As Integer
 
         On Error GoTo ErrHandler
 
         ' All CJC manuals sit in the single ce\document folder and are named by ID alone.
         FileName = msAppPath & "\osas\bbj\" & "ce\document\" & AppPDFsAppID_CJC(Index + 1) & "DOC.PDF"
 
-        X = ShellExecute(Me.Handle.ToInt32, Nothing, FileName, Nothing, "", 3)
+        ShellExecute(Me.Handle.ToInt32, Nothing, FileName, Nothing, "", 3)
 
         Exit Sub
 
