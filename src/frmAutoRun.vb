@@ -71,9 +71,9 @@ Friend Class frmAutoRun
 						'Shell of setup.jar
 						' setup.jar is on the CD, in the program's folder.
 						ChDir(msAppPath)
-						' Style 0 starts java with a hidden window, and Shell returns without
+						' Hide starts java with no window shown, and Shell returns without
 						' waiting, so End then closes the menu while the installer runs on.
-						Shell("java -jar setup.jar", 0)
+						Shell("java -jar setup.jar", AppWinStyle.Hide)
 						
 						'End
 						End
@@ -83,7 +83,7 @@ Friend Class frmAutoRun
 					Case 2
 						' "." opens the CD's folder, the program's own, in Explorer.
 						ChDir(msAppPath)
-						Shell("Explorer .", 1)
+						Shell("Explorer .", AppWinStyle.NormalFocus)
 					Case 3
 						frmBasis.ShowDialog()
 		End Select
